@@ -1,56 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents RevLimit As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label82 As System.Windows.Forms.Label
-    Friend WithEvents StaticAngle As System.Windows.Forms.NumericUpDown
-    Friend WithEvents DelayComp As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label85 As System.Windows.Forms.Label
-    Friend WithEvents PulsesPerRev As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label84 As System.Windows.Forms.Label
-    Friend WithEvents IgnAnglePoint10Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint9Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint8Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint7Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint6Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents IgnAnglePoint5Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint4Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint3Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint2Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents IgnAnglePoint1Map2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label86 As System.Windows.Forms.Label
-    Friend WithEvents IgnitionMap As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label89 As System.Windows.Forms.Label
-    Friend WithEvents Advance As System.Windows.Forms.NumericUpDown
-    Friend WithEvents ButtonProgram As System.Windows.Forms.Button
-    Friend WithEvents LabelProgram As System.Windows.Forms.Label
-    Friend WithEvents LabelRead As System.Windows.Forms.Label
-    Friend WithEvents ButtonRead As System.Windows.Forms.Button
-    Friend WithEvents ConnectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
-    Friend WithEvents Label94 As System.Windows.Forms.Label
-    Friend WithEvents ButtonMinusIgn2 As System.Windows.Forms.Button
-    Friend WithEvents ButtonPlusIgn2 As System.Windows.Forms.Button
-    Friend WithEvents Label199 As System.Windows.Forms.Label
-    Friend WithEvents ButtonMinusIgn1 As System.Windows.Forms.Button
-    Friend WithEvents ButtonPlusIgn1 As System.Windows.Forms.Button
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents IgnMapSw As System.Windows.Forms.CheckBox
-    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents TriggerMode_1 As System.Windows.Forms.CheckBox
-    Friend WithEvents TriggerMode_2 As System.Windows.Forms.CheckBox
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents StartRpm As System.Windows.Forms.NumericUpDown
-    Friend WithEvents LabelStartingRetard As System.Windows.Forms.Label
-    Friend WithEvents StartingRetard As System.Windows.Forms.NumericUpDown
-    Friend WithEvents LabelStaticAngle2 As System.Windows.Forms.Label
-    Friend WithEvents StaticAngle2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents LabelStaticAngle2_ As System.Windows.Forms.Label
-
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
         CollectData()
 

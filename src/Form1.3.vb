@@ -72,7 +72,7 @@ Partial Public Class Form1
 
         ' Both adapter buffers are purged before identification, so bytes left over from an
         ' earlier exchange cannot come ahead of the identification reply.
-        If D2XX_mod.FT_Purge(ftHandle, D2XX_mod.FT_PURGE.FT_PURGE_RX + D2XX_mod.FT_PURGE.FT_PURGE_TX) <> D2XX_mod.FT_STATUS.FT_OK Then
+        If D2XX_mod.FT_Purge(ftHandle, D2XX_mod.FT_PURGE_RX + D2XX_mod.FT_PURGE_TX) <> D2XX_mod.FT_STATUS.FT_OK Then
             comErr = 1
             ' This path leaves the sub without reaching L0, so the display keeps its state from
             ' the previous tick.
