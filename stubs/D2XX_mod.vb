@@ -43,6 +43,11 @@ Module D2XX_mod
         Return value
     End Function
 
+    ' True for the handle of the adapter as last opened.
+    Private Function Opened(ByVal handle As Integer) As Boolean
+        Return handle <> 0 And handle = openHandle
+    End Function
+
     Public Function FT_Open(ByVal index As Integer, ByRef handle As Integer) As FT_STATUS
         If index <> 0 Or Setting("DALVELIN_NO_ADAPTER", "0") = "1" Then Return FT_STATUS.FT_DEVICE_NOT_FOUND
 
@@ -72,7 +77,7 @@ Module D2XX_mod
     End Function
 
     Public Function FT_GetStatus(ByVal handle As Integer, ByRef rxBytes As UInteger, ByRef txBytes As UInteger, ByRef eventStatus As UInteger) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         rxBytes = CUInt(rxQueue.Count)
         txBytes = 0
         eventStatus = 0
@@ -80,26 +85,26 @@ Module D2XX_mod
     End Function
 
     Public Function FT_SetRts(ByVal handle As Integer) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         rtsHigh = True
         Return FT_STATUS.FT_OK
     End Function
 
     Public Function FT_ClrRts(ByVal handle As Integer) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         rtsHigh = False
         Return FT_STATUS.FT_OK
     End Function
 
     Public Function FT_GetModemStatus(ByVal handle As Integer, ByRef modemStatus As UInteger) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         modemStatus = 0
         If ModuleOnLine() Then modemStatus = FT_CTS
         Return FT_STATUS.FT_OK
     End Function
 
     Public Function FT_Purge(ByVal handle As Integer, ByVal mask As UInteger) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         If (mask And FT_PURGE_RX) <> 0 Then rxQueue.Clear()
         If (mask And FT_PURGE_TX) <> 0 Then txCommand.Clear()
         Return FT_STATUS.FT_OK
@@ -109,7 +114,7 @@ Module D2XX_mod
     ''' Each character of buffer is one byte, 0 to 255.
     ''' </summary>
     Public Function FT_Write(ByVal handle As Integer, ByVal buffer As String, ByVal count As UInteger, ByRef written As UInteger) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         For i As Integer = 0 To CInt(count) - 1
             If ModuleOnLine() Then ModuleReceive(CByte(AscW(buffer.Chars(i))))
         Next
@@ -118,7 +123,7 @@ Module D2XX_mod
     End Function
 
     Public Function FT_Read(ByVal handle As Integer, ByVal buffer() As Byte, ByVal count As UInteger, ByRef bytesRead As UInteger) As FT_STATUS
-        If handle <> openHandle Or handle = 0 Then Return FT_STATUS.FT_INVALID_HANDLE
+        If Not Opened(handle) Then Return FT_STATUS.FT_INVALID_HANDLE
         bytesRead = 0
         While bytesRead < count And rxQueue.Count > 0
             buffer(CInt(bytesRead)) = rxQueue.Dequeue()
