@@ -148,8 +148,8 @@ Module Controller_mod
 
         value = CStr(ConvertStrToDec(StringIn.Substring(198, 2)))
         rtnString = rtnString + "0f: " + value + " <ign sw>" + vbCrLf
-        ' Advance is the one signed byte, in tenths of a degree. The writer stores it as a
-        ' two's-complement low byte.
+        ' Advance and starting retard are signed bytes, in tenths of a degree. The writer stores
+        ' them as two's-complement low bytes.
         value = CStr(ConvertStrToSignedDec(StringIn.Substring(200, 2)) / 10)
         rtnString = rtnString + "10: " + value + " <advance>" + vbCrLf
         value = CStr(ConvertStrToDec(StringIn.Substring(202, 2)))
@@ -158,7 +158,7 @@ Module Controller_mod
         rtnString = rtnString + "12: " + value + " <start rpm>" + vbCrLf
         value = CStr(ConvertStrToDec(StringIn.Substring(206, 2)) / 10)
         rtnString = rtnString + "13: " + value + " <static angle 2>" + vbCrLf
-        value = CStr(ConvertStrToDec(StringIn.Substring(208, 2)) / 10)
+        value = CStr(ConvertStrToSignedDec(StringIn.Substring(208, 2)) / 10)
         rtnString = rtnString + "14: " + value + " <starting retard>" + vbCrLf
         Return rtnString
     End Function

@@ -30,11 +30,12 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub ConvertAvrEepDataToString_ReadsSignedAdvanceAndRpmSuffix()
+    Public Sub ConvertAvrEepDataToString_ReadsSignedAdvanceAndRetardAndRpmSuffix()
         Dim hex As New Text.StringBuilder(New String("0"c, 210))
         hex.Remove(0, 4).Insert(0, "7D00")       'static angle 12.5
         hex.Remove(152, 4).Insert(152, "2D00")   'map 1 rpm points 4500 and 0
         hex.Remove(200, 2).Insert(200, "E7")     'advance -2.5
+        hex.Remove(208, 2).Insert(208, "F6")     'starting retard -1.0
         AvrDeviceVerTxt = "PSR-X-T"
 
         Dim text As String = ConvertAvrEepDataToString(hex.ToString())
@@ -42,6 +43,7 @@ Public Class RuleTests
         Assert.Contains("05: 12.5 <static angle>", text)
         Assert.Contains("0c: 4500 000 000", text)
         Assert.Contains("10: -2.5 <advance>", text)
+        Assert.Contains("14: -1 <starting retard>", text)
     End Sub
 
     <Fact>
