@@ -71,7 +71,7 @@ Public Class FormMonitor
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         ExitButton = 1
         If Timer1.Enabled = False Then Exit Sub
-        Call FT_Purge(ftHandle, 1)
+        Call FT_Purge(ftHandle, FT_PURGE_RX)
         Timer1.Enabled = False
         Form1.Enabled = True
         Form1.Timer1.Enabled = True
