@@ -550,16 +550,16 @@ Module Controller_mod
                         " <nr ign points>" + vbCrLf
 
         ' Written as 0 or 1 so ShowDataString can turn it back into a Boolean.
-        value = CStr(0)
-        If Form1.IgnMapSw.Checked Then value = CStr(1)            'ign map on/off
+        value = "0"
+        If Form1.IgnMapSw.Checked Then value = "1"               'ign map on/off
         avrDataString = avrDataString + "0f: " + value + " <ign sw>" + vbCrLf
 
         value = CStr(Form1.Advance.Value * 10 / 10)               'advance
         avrDataString = avrDataString + "10: " + value + " <advance>" + vbCrLf
 
         ' Trigger mode is 1 unless the mode 2 box is checked.
-        value = CStr(1)
-        If Form1.TriggerMode_2.Checked Then value = CStr(2)       'trigger mode
+        value = "1"
+        If Form1.TriggerMode_2.Checked Then value = "2"          'trigger mode
         avrDataString = avrDataString + "11: " + value + " <trigger mode>" + vbCrLf
 
         value = CStr(Form1.StartRpm.Value)

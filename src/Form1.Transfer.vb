@@ -135,7 +135,7 @@ Partial Public Class Form1
                 LabelProgram.Text = "verifying"
                 Application.DoEvents()
 
-                eepString = (ConvertAvrEepDataToString(ReadAllEep(114)))
+                eepString = ConvertAvrEepDataToString(ReadAllEep(114))
 
                 ' ConvertAvrStringToEepData overwrites dataArray, so the written bytes are copied
                 ' out first to compare against the readback.

@@ -43,12 +43,12 @@ Module Func_mod
         Dim lowerByte, upperByte As Byte
 
         upperByte = CByte(Val(Str.Substring(0, 1)) * 16)
-        If Str.Substring(0, 1) = "A" Then upperByte = CByte(160)
-        If Str.Substring(0, 1) = "B" Then upperByte = CByte(176)
-        If Str.Substring(0, 1) = "C" Then upperByte = CByte(192)
-        If Str.Substring(0, 1) = "D" Then upperByte = CByte(208)
-        If Str.Substring(0, 1) = "E" Then upperByte = CByte(224)
-        If Str.Substring(0, 1) = "F" Then upperByte = CByte(240)
+        If Str.Substring(0, 1) = "A" Then upperByte = 160
+        If Str.Substring(0, 1) = "B" Then upperByte = 176
+        If Str.Substring(0, 1) = "C" Then upperByte = 192
+        If Str.Substring(0, 1) = "D" Then upperByte = 208
+        If Str.Substring(0, 1) = "E" Then upperByte = 224
+        If Str.Substring(0, 1) = "F" Then upperByte = 240
         lowerByte = CByte(upperByte + Val(Str.Substring(1, 1)))
         If Str.Substring(1, 1) = "A" Then lowerByte = CByte(lowerByte + 10)
         If Str.Substring(1, 1) = "B" Then lowerByte = CByte(lowerByte + 11)
@@ -126,10 +126,8 @@ Module Func_mod
             If comErr = 1 Then Exit Sub
             ftConnectStatus = 1
         Else
-            Dim ftStatus As D2XX_mod.FT_STATUS
             ' A failed status check drops both connection flags and skips the com test.
-            ftStatus = D2XX_mod.FT_GetStatus(ftHandle, rxSize, txSize, bW)
-            If ftStatus <> D2XX_mod.FT_STATUS.FT_OK Then
+            If D2XX_mod.FT_GetStatus(ftHandle, rxSize, txSize, bW) <> D2XX_mod.FT_STATUS.FT_OK Then
                 ftConnectStatus = 0
                 avrConnectStatus = 0
                 Exit Sub
