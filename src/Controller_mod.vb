@@ -36,22 +36,21 @@ Module Controller_mod
         value = CStr(ConvertStrToDec(StringIn.Substring(10, 2)))
         rtnString = rtnString + "09: " + value + " <ign setting nr>" + vbCrLf
 
-        Dim ign1, ign2, ign3, ign4, ign5, ign6, ign7, ign8, ign9 As String
+        Dim ign2, ign3, ign4, ign5, ign6, ign7, ign8, ign9, ign10 As String
         ' Characters 52 to 91 are bytes 28 to 47, ten points of two bytes each, in tenths of a
         ' degree.
         value = CStr(Convert16StrToDec(StringIn.Substring(52, 4)) / 10)
-        ign1 = CStr(Convert16StrToDec(StringIn.Substring(56, 4)) / 10)
-        ign2 = CStr(Convert16StrToDec(StringIn.Substring(60, 4)) / 10)
-        ign3 = CStr(Convert16StrToDec(StringIn.Substring(64, 4)) / 10)
-        ign4 = CStr(Convert16StrToDec(StringIn.Substring(68, 4)) / 10)
-        ign5 = CStr(Convert16StrToDec(StringIn.Substring(72, 4)) / 10)
-        ign6 = CStr(Convert16StrToDec(StringIn.Substring(76, 4)) / 10)
-        ign7 = CStr(Convert16StrToDec(StringIn.Substring(80, 4)) / 10)
-        ign8 = CStr(Convert16StrToDec(StringIn.Substring(84, 4)) / 10)
-        ign9 = CStr(Convert16StrToDec(StringIn.Substring(88, 4)) / 10)
+        ign2 = CStr(Convert16StrToDec(StringIn.Substring(56, 4)) / 10)
+        ign3 = CStr(Convert16StrToDec(StringIn.Substring(60, 4)) / 10)
+        ign4 = CStr(Convert16StrToDec(StringIn.Substring(64, 4)) / 10)
+        ign5 = CStr(Convert16StrToDec(StringIn.Substring(68, 4)) / 10)
+        ign6 = CStr(Convert16StrToDec(StringIn.Substring(72, 4)) / 10)
+        ign7 = CStr(Convert16StrToDec(StringIn.Substring(76, 4)) / 10)
+        ign8 = CStr(Convert16StrToDec(StringIn.Substring(80, 4)) / 10)
+        ign9 = CStr(Convert16StrToDec(StringIn.Substring(84, 4)) / 10)
+        ign10 = CStr(Convert16StrToDec(StringIn.Substring(88, 4)) / 10)
         rtnString = rtnString + "0a: " + _
                     value + " " + _
-                    ign1 + " " + _
                     ign2 + " " + _
                     ign3 + " " + _
                     ign4 + " " + _
@@ -59,23 +58,23 @@ Module Controller_mod
                     ign6 + " " + _
                     ign7 + " " + _
                     ign8 + " " + _
-                    ign9 + _
+                    ign9 + " " + _
+                    ign10 + _
                     " <ign angle #1>" + vbCrLf
 
         ' Characters 92 to 131 are bytes 48 to 67.
         value = CStr(Convert16StrToDec(StringIn.Substring(92, 4)) / 10)
-        ign1 = CStr(Convert16StrToDec(StringIn.Substring(96, 4)) / 10)
-        ign2 = CStr(Convert16StrToDec(StringIn.Substring(100, 4)) / 10)
-        ign3 = CStr(Convert16StrToDec(StringIn.Substring(104, 4)) / 10)
-        ign4 = CStr(Convert16StrToDec(StringIn.Substring(108, 4)) / 10)
-        ign5 = CStr(Convert16StrToDec(StringIn.Substring(112, 4)) / 10)
-        ign6 = CStr(Convert16StrToDec(StringIn.Substring(116, 4)) / 10)
-        ign7 = CStr(Convert16StrToDec(StringIn.Substring(120, 4)) / 10)
-        ign8 = CStr(Convert16StrToDec(StringIn.Substring(124, 4)) / 10)
-        ign9 = CStr(Convert16StrToDec(StringIn.Substring(128, 4)) / 10)
+        ign2 = CStr(Convert16StrToDec(StringIn.Substring(96, 4)) / 10)
+        ign3 = CStr(Convert16StrToDec(StringIn.Substring(100, 4)) / 10)
+        ign4 = CStr(Convert16StrToDec(StringIn.Substring(104, 4)) / 10)
+        ign5 = CStr(Convert16StrToDec(StringIn.Substring(108, 4)) / 10)
+        ign6 = CStr(Convert16StrToDec(StringIn.Substring(112, 4)) / 10)
+        ign7 = CStr(Convert16StrToDec(StringIn.Substring(116, 4)) / 10)
+        ign8 = CStr(Convert16StrToDec(StringIn.Substring(120, 4)) / 10)
+        ign9 = CStr(Convert16StrToDec(StringIn.Substring(124, 4)) / 10)
+        ign10 = CStr(Convert16StrToDec(StringIn.Substring(128, 4)) / 10)
         rtnString = rtnString + "0b: " + _
                     value + " " + _
-                    ign1 + " " + _
                     ign2 + " " + _
                     ign3 + " " + _
                     ign4 + " " + _
@@ -83,27 +82,27 @@ Module Controller_mod
                     ign6 + " " + _
                     ign7 + " " + _
                     ign8 + " " + _
-                    ign9 + _
+                    ign9 + " " + _
+                    ign10 + _
                     " <ign angle #2>" + vbCrLf
 
-        Dim rev1, rev2, rev3, rev4, rev5, rev6, rev7, rev8, rev9 As String
+        Dim rev2, rev3, rev4, rev5, rev6, rev7, rev8, rev9, rev10 As String
         ' Characters 132 to 151 (bytes 68 to 77) are not read. ConvertAvrStringToEepData always
         ' writes a fixed rpm definition there.
         value = CStr(ConvertStrToDec(StringIn.Substring(152, 2)))
-        rev1 = CStr(ConvertStrToDec(StringIn.Substring(154, 2)))
-        rev2 = CStr(ConvertStrToDec(StringIn.Substring(156, 2)))
-        rev3 = CStr(ConvertStrToDec(StringIn.Substring(158, 2)))
-        rev4 = CStr(ConvertStrToDec(StringIn.Substring(160, 2)))
-        rev5 = CStr(ConvertStrToDec(StringIn.Substring(162, 2)))
-        rev6 = CStr(ConvertStrToDec(StringIn.Substring(164, 2)))
-        rev7 = CStr(ConvertStrToDec(StringIn.Substring(166, 2)))
-        rev8 = CStr(ConvertStrToDec(StringIn.Substring(168, 2)))
-        rev9 = CStr(ConvertStrToDec(StringIn.Substring(170, 2)))
+        rev2 = CStr(ConvertStrToDec(StringIn.Substring(154, 2)))
+        rev3 = CStr(ConvertStrToDec(StringIn.Substring(156, 2)))
+        rev4 = CStr(ConvertStrToDec(StringIn.Substring(158, 2)))
+        rev5 = CStr(ConvertStrToDec(StringIn.Substring(160, 2)))
+        rev6 = CStr(ConvertStrToDec(StringIn.Substring(162, 2)))
+        rev7 = CStr(ConvertStrToDec(StringIn.Substring(164, 2)))
+        rev8 = CStr(ConvertStrToDec(StringIn.Substring(166, 2)))
+        rev9 = CStr(ConvertStrToDec(StringIn.Substring(168, 2)))
+        rev10 = CStr(ConvertStrToDec(StringIn.Substring(170, 2)))
         ' Hundreds are shown by appending "00", not by multiplying: byte 45 becomes "4500", and
         ' byte 0 becomes "000", which still reads back as 0.
         rtnString = rtnString + "0c: " + _
                     value + "00 " + _
-                    rev1 + "00 " + _
                     rev2 + "00 " + _
                     rev3 + "00 " + _
                     rev4 + "00 " + _
@@ -111,22 +110,22 @@ Module Controller_mod
                     rev6 + "00 " + _
                     rev7 + "00 " + _
                     rev8 + "00 " + _
-                    rev9 + "00" + _
+                    rev9 + "00 " + _
+                    rev10 + "00" + _
                     " <ign rev #1>" + vbCrLf
 
         value = CStr(ConvertStrToDec(StringIn.Substring(172, 2)))
-        rev1 = CStr(ConvertStrToDec(StringIn.Substring(174, 2)))
-        rev2 = CStr(ConvertStrToDec(StringIn.Substring(176, 2)))
-        rev3 = CStr(ConvertStrToDec(StringIn.Substring(178, 2)))
-        rev4 = CStr(ConvertStrToDec(StringIn.Substring(180, 2)))
-        rev5 = CStr(ConvertStrToDec(StringIn.Substring(182, 2)))
-        rev6 = CStr(ConvertStrToDec(StringIn.Substring(184, 2)))
-        rev7 = CStr(ConvertStrToDec(StringIn.Substring(186, 2)))
-        rev8 = CStr(ConvertStrToDec(StringIn.Substring(188, 2)))
-        rev9 = CStr(ConvertStrToDec(StringIn.Substring(190, 2)))
+        rev2 = CStr(ConvertStrToDec(StringIn.Substring(174, 2)))
+        rev3 = CStr(ConvertStrToDec(StringIn.Substring(176, 2)))
+        rev4 = CStr(ConvertStrToDec(StringIn.Substring(178, 2)))
+        rev5 = CStr(ConvertStrToDec(StringIn.Substring(180, 2)))
+        rev6 = CStr(ConvertStrToDec(StringIn.Substring(182, 2)))
+        rev7 = CStr(ConvertStrToDec(StringIn.Substring(184, 2)))
+        rev8 = CStr(ConvertStrToDec(StringIn.Substring(186, 2)))
+        rev9 = CStr(ConvertStrToDec(StringIn.Substring(188, 2)))
+        rev10 = CStr(ConvertStrToDec(StringIn.Substring(190, 2)))
         rtnString = rtnString + "0d: " + _
                     value + "00 " + _
-                    rev1 + "00 " + _
                     rev2 + "00 " + _
                     rev3 + "00 " + _
                     rev4 + "00 " + _
@@ -134,7 +133,8 @@ Module Controller_mod
                     rev6 + "00 " + _
                     rev7 + "00 " + _
                     rev8 + "00 " + _
-                    rev9 + "00" + _
+                    rev9 + "00 " + _
+                    rev10 + "00" + _
                     " <ign rev #2>" + vbCrLf
 
         Dim nrPt1, nrPt2 As String
@@ -443,20 +443,19 @@ Module Controller_mod
         avrDataString = avrDataString + "09: " + value + " <ign setting nr>" + vbCrLf
 
         'ignition map number 1
-        Dim ign1, ign2, ign3, ign4, ign5, ign6, ign7, ign8, ign9 As String
+        Dim ign2, ign3, ign4, ign5, ign6, ign7, ign8, ign9, ign10 As String
         value = CStr(Form1.IgnAnglePoint1Map1.Value)
-        ign1 = CStr(Form1.IgnAnglePoint2Map1.Value)
-        ign2 = CStr(Form1.IgnAnglePoint3Map1.Value)
-        ign3 = CStr(Form1.IgnAnglePoint4Map1.Value)
-        ign4 = CStr(Form1.IgnAnglePoint5Map1.Value)
-        ign5 = CStr(Form1.IgnAnglePoint6Map1.Value)
-        ign6 = CStr(Form1.IgnAnglePoint7Map1.Value)
-        ign7 = CStr(Form1.IgnAnglePoint8Map1.Value)
-        ign8 = CStr(Form1.IgnAnglePoint9Map1.Value)
-        ign9 = CStr(Form1.IgnAnglePoint10Map1.Value)
+        ign2 = CStr(Form1.IgnAnglePoint2Map1.Value)
+        ign3 = CStr(Form1.IgnAnglePoint3Map1.Value)
+        ign4 = CStr(Form1.IgnAnglePoint4Map1.Value)
+        ign5 = CStr(Form1.IgnAnglePoint5Map1.Value)
+        ign6 = CStr(Form1.IgnAnglePoint6Map1.Value)
+        ign7 = CStr(Form1.IgnAnglePoint7Map1.Value)
+        ign8 = CStr(Form1.IgnAnglePoint8Map1.Value)
+        ign9 = CStr(Form1.IgnAnglePoint9Map1.Value)
+        ign10 = CStr(Form1.IgnAnglePoint10Map1.Value)
         avrDataString = avrDataString + "0a: " + _
                         value + " " + _
-                        ign1 + " " + _
                         ign2 + " " + _
                         ign3 + " " + _
                         ign4 + " " + _
@@ -464,23 +463,23 @@ Module Controller_mod
                         ign6 + " " + _
                         ign7 + " " + _
                         ign8 + " " + _
-                        ign9 + _
+                        ign9 + " " + _
+                        ign10 + _
                         " <ign angle #1>" + vbCrLf
 
         'ignition map number 2
         value = CStr(Form1.IgnAnglePoint1Map2.Value)
-        ign1 = CStr(Form1.IgnAnglePoint2Map2.Value)
-        ign2 = CStr(Form1.IgnAnglePoint3Map2.Value)
-        ign3 = CStr(Form1.IgnAnglePoint4Map2.Value)
-        ign4 = CStr(Form1.IgnAnglePoint5Map2.Value)
-        ign5 = CStr(Form1.IgnAnglePoint6Map2.Value)
-        ign6 = CStr(Form1.IgnAnglePoint7Map2.Value)
-        ign7 = CStr(Form1.IgnAnglePoint8Map2.Value)
-        ign8 = CStr(Form1.IgnAnglePoint9Map2.Value)
-        ign9 = CStr(Form1.IgnAnglePoint10Map2.Value)
+        ign2 = CStr(Form1.IgnAnglePoint2Map2.Value)
+        ign3 = CStr(Form1.IgnAnglePoint3Map2.Value)
+        ign4 = CStr(Form1.IgnAnglePoint4Map2.Value)
+        ign5 = CStr(Form1.IgnAnglePoint5Map2.Value)
+        ign6 = CStr(Form1.IgnAnglePoint6Map2.Value)
+        ign7 = CStr(Form1.IgnAnglePoint7Map2.Value)
+        ign8 = CStr(Form1.IgnAnglePoint8Map2.Value)
+        ign9 = CStr(Form1.IgnAnglePoint9Map2.Value)
+        ign10 = CStr(Form1.IgnAnglePoint10Map2.Value)
         avrDataString = avrDataString + "0b: " + _
                         value + " " + _
-                        ign1 + " " + _
                         ign2 + " " + _
                         ign3 + " " + _
                         ign4 + " " + _
@@ -488,26 +487,26 @@ Module Controller_mod
                         ign6 + " " + _
                         ign7 + " " + _
                         ign8 + " " + _
-                        ign9 + _
+                        ign9 + " " + _
+                        ign10 + _
                         " <ign angle #2>" + vbCrLf
 
         'ign map rev#1
-        Dim rev1, rev2, rev3, rev4, rev5, rev6, rev7, rev8, rev9 As String
+        Dim rev2, rev3, rev4, rev5, rev6, rev7, rev8, rev9, rev10 As String
         ' Rpm points are written as the full rpm shown in the form, without the "00" suffix added
         ' by the reader. ConvertAvrStringToEepData divides by 100 either way.
         value = CStr(Form1.IgnRpmPoint1Map1.Value)
-        rev1 = CStr(Form1.IgnRpmPoint2Map1.Value)
-        rev2 = CStr(Form1.IgnRpmPoint3Map1.Value)
-        rev3 = CStr(Form1.IgnRpmPoint4Map1.Value)
-        rev4 = CStr(Form1.IgnRpmPoint5Map1.Value)
-        rev5 = CStr(Form1.IgnRpmPoint6Map1.Value)
-        rev6 = CStr(Form1.IgnRpmPoint7Map1.Value)
-        rev7 = CStr(Form1.IgnRpmPoint8Map1.Value)
-        rev8 = CStr(Form1.IgnRpmPoint9Map1.Value)
-        rev9 = CStr(Form1.IgnRpmPoint10Map1.Value)
+        rev2 = CStr(Form1.IgnRpmPoint2Map1.Value)
+        rev3 = CStr(Form1.IgnRpmPoint3Map1.Value)
+        rev4 = CStr(Form1.IgnRpmPoint4Map1.Value)
+        rev5 = CStr(Form1.IgnRpmPoint5Map1.Value)
+        rev6 = CStr(Form1.IgnRpmPoint6Map1.Value)
+        rev7 = CStr(Form1.IgnRpmPoint7Map1.Value)
+        rev8 = CStr(Form1.IgnRpmPoint8Map1.Value)
+        rev9 = CStr(Form1.IgnRpmPoint9Map1.Value)
+        rev10 = CStr(Form1.IgnRpmPoint10Map1.Value)
         avrDataString = avrDataString + "0c: " + _
                   value + " " + _
-                  rev1 + " " + _
                   rev2 + " " + _
                   rev3 + " " + _
                   rev4 + " " + _
@@ -515,22 +514,22 @@ Module Controller_mod
                   rev6 + " " + _
                   rev7 + " " + _
                   rev8 + " " + _
-                  rev9 + " <ign rev #1>" + vbCrLf
+                  rev9 + " " + _
+                  rev10 + " <ign rev #1>" + vbCrLf
 
         'ign map rev#2
         value = CStr(Form1.IgnRpmPoint1Map2.Value)
-        rev1 = CStr(Form1.IgnRpmPoint2Map2.Value)
-        rev2 = CStr(Form1.IgnRpmPoint3Map2.Value)
-        rev3 = CStr(Form1.IgnRpmPoint4Map2.Value)
-        rev4 = CStr(Form1.IgnRpmPoint5Map2.Value)
-        rev5 = CStr(Form1.IgnRpmPoint6Map2.Value)
-        rev6 = CStr(Form1.IgnRpmPoint7Map2.Value)
-        rev7 = CStr(Form1.IgnRpmPoint8Map2.Value)
-        rev8 = CStr(Form1.IgnRpmPoint9Map2.Value)
-        rev9 = CStr(Form1.IgnRpmPoint10Map2.Value)
+        rev2 = CStr(Form1.IgnRpmPoint2Map2.Value)
+        rev3 = CStr(Form1.IgnRpmPoint3Map2.Value)
+        rev4 = CStr(Form1.IgnRpmPoint4Map2.Value)
+        rev5 = CStr(Form1.IgnRpmPoint5Map2.Value)
+        rev6 = CStr(Form1.IgnRpmPoint6Map2.Value)
+        rev7 = CStr(Form1.IgnRpmPoint7Map2.Value)
+        rev8 = CStr(Form1.IgnRpmPoint8Map2.Value)
+        rev9 = CStr(Form1.IgnRpmPoint9Map2.Value)
+        rev10 = CStr(Form1.IgnRpmPoint10Map2.Value)
         avrDataString = avrDataString + "0d: " + _
                   value + " " + _
-                  rev1 + " " + _
                   rev2 + " " + _
                   rev3 + " " + _
                   rev4 + " " + _
@@ -538,15 +537,16 @@ Module Controller_mod
                   rev6 + " " + _
                   rev7 + " " + _
                   rev8 + " " + _
-                  rev9 + " <ign rev #2>" + vbCrLf
+                  rev9 + " " + _
+                  rev10 + " <ign rev #2>" + vbCrLf
         'ign map end
 
-        Dim nrPt1 As String
+        Dim nrPt2 As String
         value = CStr(Form1.NrIgnPoints1.Value)
-        nrPt1 = CStr(Form1.NrIgnPoints2.Value)
+        nrPt2 = CStr(Form1.NrIgnPoints2.Value)
         avrDataString = avrDataString + "0e: " + _
                         value + " " + _
-                        nrPt1 + _
+                        nrPt2 + _
                         " <nr ign points>" + vbCrLf
 
         ' Written as 0 or 1 so ShowDataString can turn it back into a Boolean.
