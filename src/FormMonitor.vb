@@ -4,7 +4,7 @@ Public Class FormMonitor
 
 #Region " Form events "
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim dummyStr As String
+        Dim dataStr As String
         Dim i As Byte
 
         ' Both timers stop so this tick cannot re-enter and Form1 does not poll the link during
@@ -18,34 +18,34 @@ Public Class FormMonitor
             'Read system data
             Call AVR_SetAddress(0)
             If comErr = 1 Then Continue For
-            dummyStr = Avr_ReadData()
+            dataStr = Avr_ReadData()
             If comErr = 1 Then Continue For
-            dummyStr = dummyStr + Avr_ReadData()
+            dataStr = dataStr + Avr_ReadData()
             If comErr = 1 Then Continue For
 
-            LabelRpm.Text = Convert16StrToDec(dummyStr)
+            LabelRpm.Text = Convert16StrToDec(dataStr)
 
-            dummyStr = Avr_ReadData()
+            dataStr = Avr_ReadData()
             If comErr = 1 Then Continue For
-            dummyStr = dummyStr + Avr_ReadData()
+            dataStr = dataStr + Avr_ReadData()
             If comErr = 1 Then Continue For
 
             ' Device reports tenths of a degree, so 125 shows as 12.5.
-            Dim IgnAngle As Decimal = Convert16StrToDec(dummyStr) / 10
+            Dim IgnAngle As Decimal = Convert16StrToDec(dataStr) / 10
             LabelIgnAngle.Text = Format(IgnAngle, "0.0")
 
             'Read monitor data
             Call AVR_SetAddress(6)
             If comErr = 1 Then Continue For
-            dummyStr = Avr_ReadData()
+            dataStr = Avr_ReadData()
             If comErr = 1 Then Continue For
-            Dim CurrentIgnMap As String = ConvertStrToDec(dummyStr)
+            Dim CurrentIgnMap As String = ConvertStrToDec(dataStr)
             LabelIgnMap.Text = "#" & CurrentIgnMap
 
             Call AVR_SetAddress(13)
-            dummyStr = Avr_ReadData()
+            dataStr = Avr_ReadData()
             If comErr = 1 Then Continue For
-            Dim CurrentRevLimitStatus As String = ConvertStrToDec(dummyStr)
+            Dim CurrentRevLimitStatus As String = ConvertStrToDec(dataStr)
 
             '0=NOT_ACTIVE
             If CurrentRevLimitStatus = 0 Then LabelRevLimit.Text = ""
